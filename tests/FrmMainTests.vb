@@ -3,7 +3,6 @@ Public Class FrmMainTests
     Public Sub StartShowsButtonsWithInfoHidden()
         Using f As New frmMain
             f.Show()
-            Application.DoEvents()
             Assert.Equal(0, CInt(f.Icon.ToBitmap().GetPixel(8, 8).A))
             Assert.True(f.Controls("cmdDetails").Visible)
             Assert.True(f.Controls("cmdClose").Visible)
